@@ -1,9 +1,10 @@
 Option Strict Off
 Option Explicit On
 
-Namespace eReport
 Partial Public Class DataSet1
     Inherits Global.System.Data.DataSet
+    
+    Public Delegate Sub tblXMLProductionRowChangeEventHandler(ByVal sender As Object, ByVal e As tblXMLProductionRowChangeEvent)
     
     Partial Public Class tblXMLProductionDataTable
         Inherits Global.System.Data.DataTable
@@ -44,6 +45,63 @@ Partial Public Class DataSet1
         Private columnProdDescription As Global.System.Data.DataColumn
         
         Private columnProdComment As Global.System.Data.DataColumn
+        
+        Public Sub New()
+            MyBase.New("tblXMLProduction")
+            Me.InitClass
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New(table.TableName)
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+            Me.DisplayExpression = table.DisplayExpression
+        End Sub
+        
+        Friend ReadOnly Property PrimaryKeyColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPrimaryKey
+            End Get
+        End Property
+        
+        Friend ReadOnly Property ForeignKeyColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnForeignKey
+            End Get
+        End Property
+        
+        Friend ReadOnly Property ProdTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnProdType
+            End Get
+        End Property
+        
+        Friend ReadOnly Property ProdBeginInventoryColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnProdBeginInventory
+            End Get
+        End Property
+        
+        Friend ReadOnly Property ProdEndInventoryColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnProdEndInventory
+            End Get
+        End Property
+        
+        Friend ReadOnly Property ProdUnitsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnProdUnits
+            End Get
+        End Property
         
         Friend ReadOnly Property ProdQuantityColumn() As Global.System.Data.DataColumn
             Get
@@ -698,6 +756,8 @@ Partial Public Class DataSet1
         End Property
     End Class
     
+    Public Delegate Sub tblQCLogRowChangeEventHandler(ByVal sender As Object, ByVal e As tblQCLogRowChangeEvent)
+    
     <Global.System.Diagnostics.DebuggerStepThrough()>  _
     Partial Public Class tblQCLogDataTable
         Inherits Global.System.Data.DataTable
@@ -721,7 +781,166 @@ Partial Public Class DataSet1
         
         Private columnQCSeverity As Global.System.Data.DataColumn
         
+        Public Sub New()
+            MyBase.New("tblQCLog")
+            Me.InitClass
+        End Sub
+        
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New(table.TableName)
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+            Me.DisplayExpression = table.DisplayExpression
+        End Sub
+        
+        Friend ReadOnly Property ErrIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnErrID
+            End Get
+        End Property
+        
+        Friend ReadOnly Property FileIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFileID
+            End Get
+        End Property
+        
+        Friend ReadOnly Property QCGroupColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnQCGroup
+            End Get
+        End Property
+        
+        Friend ReadOnly Property QCMsgColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnQCMsg
+            End Get
+        End Property
+        
+        Friend ReadOnly Property QCSeverityColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnQCSeverity
+            End Get
+        End Property
+        
+        Public Overloads Sub AddtblQCLogRow(ByVal row As tblQCLogRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        Public Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+        
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As tblQCLogDataTable = CType(MyBase.Clone,tblQCLogDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New tblQCLogDataTable
+        End Function
+        
+        Friend Sub InitVars()
+            Me.columnErrID = MyBase.Columns("ErrID")
+            Me.columnFileID = MyBase.Columns("FileID")
+            Me.columnQCGroup = MyBase.Columns("QCGroup")
+            Me.columnQCMsg = MyBase.Columns("QCMsg")
+            Me.columnQCSeverity = MyBase.Columns("QCSeverity")
+        End Sub
+        
+        Private Sub InitClass()
+            Me.columnErrID = New Global.System.Data.DataColumn("ErrID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnErrID)
+            Me.columnFileID = New Global.System.Data.DataColumn("FileID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFileID)
+            Me.columnQCGroup = New Global.System.Data.DataColumn("QCGroup", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnQCGroup)
+            Me.columnQCMsg = New Global.System.Data.DataColumn("QCMsg", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnQCMsg)
+            Me.columnQCSeverity = New Global.System.Data.DataColumn("QCSeverity", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnQCSeverity)
+        End Sub
+        
+        Public Function NewtblQCLogRow() As tblQCLogRow
+            Return CType(Me.NewRow,tblQCLogRow)
+        End Function
+        
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New tblQCLogRow(builder)
+        End Function
+        
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(tblQCLogRow)
+        End Function
+        
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent tblQCLogRowChanged(Me, New tblQCLogRowChangeEvent(CType(e.Row,tblQCLogRow), e.Action))
+        End Sub
+        
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent tblQCLogRowChanging(Me, New tblQCLogRowChangeEvent(CType(e.Row,tblQCLogRow), e.Action))
+        End Sub
+        
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent tblQCLogRowDeleted(Me, New tblQCLogRowChangeEvent(CType(e.Row,tblQCLogRow), e.Action))
+        End Sub
+        
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent tblQCLogRowDeleting(Me, New tblQCLogRowChangeEvent(CType(e.Row,tblQCLogRow), e.Action))
+        End Sub
+    End Class
+    
+    <Global.System.Diagnostics.DebuggerStepThrough()>  _
+    Public Class tblQCLogRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tabletblQCLog As tblQCLogDataTable
+        
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tabletblQCLog = CType(Me.Table,tblQCLogDataTable)
+        End Sub
+    End Class
+    
+    <Global.System.Diagnostics.DebuggerStepThrough()>  _
+    Public Class tblQCLogRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As tblQCLogRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        Public Sub New(ByVal row As tblQCLogRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        Public ReadOnly Property Row() As tblQCLogRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
     End Class
     
 End Class
-End Namespace
