@@ -50,7 +50,7 @@ Partial Class FrmImport
     Friend WithEvents cmdSaveConn As System.Windows.Forms.Button
     Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
     Friend WithEvents DsNE1 As eReportImport.dsNE
-    Friend WithEvents dseReport As eReportImport.eReport.DataSet1
+    Friend WithEvents dseReport As eReportClient.DataSet1
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
     Friend WithEvents MainMenu1 As System.Windows.Forms.MainMenu
     Friend WithEvents MenuItem1 As System.Windows.Forms.MenuItem
@@ -116,7 +116,7 @@ Partial Class FrmImport
         Me.Msg = New System.Windows.Forms.Label()
         Me.SaveFileDialog1 = New System.Windows.Forms.SaveFileDialog()
         Me.DsNE1 = New eReportImport.dsNE()
-        Me.dseReport = New eReportImport.eReport.DataSet1()
+        Me.dseReport = New eReportClient.DataSet1()
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
         Me.MainMenu1 = New System.Windows.Forms.MainMenu()
         Me.MenuItem2 = New System.Windows.Forms.MenuItem()

@@ -169,19 +169,14 @@ Public Class ClientTests
 
     <Fact>
     Public Sub SettingsSaveAndDeleteEditTheConfigFile()
-        Program.EnterProgram()
-        Dim cfg As String = Reflection.Assembly.GetEntryAssembly.Location & ".config"
-        Dim original As String = File.ReadAllText(cfg)
-        Try
-            Settings.SaveSetting("Dup", "one")
-            Settings.SaveSetting("Dup", "two")
-            Dim doc As New XmlDocument
-            doc.Load(cfg)
-            Assert.Equal("two", doc.SelectSingleNode("/configuration/appSettings/add[@key='Dup']/@value").Value)
-            Assert.Equal(1, doc.SelectNodes("/configuration/appSettings/add[@key='Dup']").Count)
-        Finally
-            File.WriteAllText(cfg, original)
-        End Try
+        KeepingConfig(Sub(cfg)
+                          Settings.SaveSetting("Dup", "one")
+                          Settings.SaveSetting("Dup", "two")
+                          Dim doc As New XmlDocument
+                          doc.Load(cfg)
+                          Assert.Equal("two", doc.SelectSingleNode("/configuration/appSettings/add[@key='Dup']/@value").Value)
+                          Assert.Equal(1, doc.SelectNodes("/configuration/appSettings/add[@key='Dup']").Count)
+                      End Sub)
 
         Dim clientCfg As String = Path.Combine(Settings.AppDir, "eReportClient.dll.config")
         File.WriteAllText(clientCfg, "<configuration><appSettings><add key=""A"" value=""1"" /><add key=""B"" value=""2"" /></appSettings></configuration>")
