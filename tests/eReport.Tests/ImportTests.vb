@@ -34,8 +34,7 @@ Public Class ImportTests
     End Function
 
     Private Shared Function NewFile(ByVal extension As String) As String
-        Dim fn As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & extension)
-        Return fn
+        Return Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & extension)
     End Function
 
     ''' <summary>

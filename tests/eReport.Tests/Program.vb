@@ -2,7 +2,8 @@ Imports System.IO
 
 ''' <summary>
 ''' Entry point of the test assembly. Settings.SaveSetting edits the entry assembly's config file,
-''' and a test domain has no entry assembly until EnterProgram runs this Main once in it.
+''' and Mono reads the app settings only when there is an entry assembly; a test domain has none
+''' until EnterProgram runs this Main once in it.
 ''' </summary>
 Public Module Program
     Sub Main()
