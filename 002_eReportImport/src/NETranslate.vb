@@ -514,6 +514,7 @@ Public Class NETranslate
                     .ForeignKey = XMLCompanyRow.PrimaryKey
                     .FacType = "SWD"
                     .FacID = DisposalRow.WellID
+                    .FacAmend = DisposalRow.Amended
                     If DisposalRow.IsWellNameNull Then
                         .SetFacNameNull()
                     Else

@@ -14,7 +14,7 @@ Public Class TranslateTests
         prod.ItemArray = New Object() {"L-7", True, "North lease", 1, 2, 30, 40, 500, "BUY1", 450, 5, "3", 85, 60, "INJ", "SWD-9", 3, DBNull.Value, 28, 900, 800, "BUY2", 50, 10}
         ds.Production.AddProductionRow(prod)
         Dim disposal = ds.Disposal.NewDisposalRow
-        disposal.ItemArray = New Object() {"SWD-9", "Disposal 9", False, 1200}
+        disposal.ItemArray = New Object() {"SWD-9", "Disposal 9", True, 1200}
         ds.Disposal.AddDisposalRow(disposal)
         For Each activity As Object() In {New Object() {"SWD-9", New Date(2026, 11, 1), 500, 20, DBNull.Value}, New Object() {"SWD-9", New Date(2026, 11, 2), 510, DBNull.Value, 7}}
             Dim row = ds.DisposalActivity.NewDisposalActivityRow
