@@ -70,17 +70,12 @@ Public Class Settings
 
         Dim blnFound As Boolean = False
 
-        ' Get the executing assembly
-        Dim Vcurr As Assembly = System.Reflection.Assembly.GetExecutingAssembly
+        ' Get the entry assembly, whose config file SaveSetting writes
+        Dim Vcurr As Assembly = System.Reflection.Assembly.GetEntryAssembly
 
         Try
 
             Dim sAppConfig As String = Vcurr.Location & ".config"
-            ' Under a bin folder, the project's app.config is edited instead:
-            ' C:\proj\bin\Debug\x.exe.config becomes C:\proj\app.config.
-            If sAppConfig.IndexOf("\bin\") > 0 Then
-                sAppConfig = sAppConfig.Substring(0, sAppConfig.IndexOf("\bin\") + 1) & "app.config"
-            End If
 
             Dim FI As New FileInfo(sAppConfig)
             Dim doc As New System.Xml.XmlDocument

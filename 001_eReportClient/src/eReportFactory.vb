@@ -95,6 +95,7 @@ Public Class eReportFactory
 
                         For Each drowInjection2 In drowFac2.GetChildRows("tblXMLFacility2tblXMLInjection2")
                             xWriter.WriteStartElement("Injection2")
+                            WriteXMLRow(xWriter, drowInjection2)
 
                             For Each drowInjPress2 In _
                                     drowInjection2.GetChildRows("tblXMLInjection2tblXMLInjPress2")

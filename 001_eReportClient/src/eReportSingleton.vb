@@ -3,8 +3,6 @@ Public Class eReportSingleton
     Private Shared m_frmMain As System.Windows.Forms.Form
 
     Private Sub New()
-        ' Creating the instance clears frmMain, so set it only after the first GetInstance call.
-        m_frmMain = Nothing
     End Sub
     ''' <summary>
     ''' Creates the single instance on first use; later calls return the same object.

@@ -45,6 +45,7 @@ Public Class ClientTests
         ds.tblXMLFacility2.AddtblXMLFacility2Row(fac2)
         Dim inj2 = ds.tblXMLInjection2.NewtblXMLInjection2Row
         inj2.ForeignKey = fac2.PrimaryKey
+        inj2.InjFluid = "Water"
         ds.tblXMLInjection2.AddtblXMLInjection2Row(inj2)
         Dim press2 = ds.tblXMLInjPress2.NewtblXMLInjPress2Row
         press2.ForeignKey = inj2.PrimaryKey
@@ -77,6 +78,7 @@ Public Class ClientTests
         Dim fac2 As DataSet1.tblXMLFacility2Row = ds.tblXMLFacility2.Rows(0)
         Assert.Equal(fac.PrimaryKey, fac2.ForeignKey)
         Assert.Equal(fac.PrimaryKey, fac2("ParentKey"))
+        Assert.Equal("Water", fac2.GettblXMLInjection2Rows(0).InjFluid)
         Assert.Equal("Tubing", CType(fac2.GettblXMLInjection2Rows(0).GetChildRows("tblXMLInjection2tblXMLInjPress2")(0), DataSet1.tblXMLInjPress2Row).InjPressLoc)
     End Sub
 
@@ -176,24 +178,23 @@ Public Class ClientTests
                           doc.Load(cfg)
                           Assert.Equal("two", doc.SelectSingleNode("/configuration/appSettings/add[@key='Dup']/@value").Value)
                           Assert.Equal(1, doc.SelectNodes("/configuration/appSettings/add[@key='Dup']").Count)
-                      End Sub)
 
-        Dim clientCfg As String = Path.Combine(Settings.AppDir, "eReportClient.dll.config")
-        File.WriteAllText(clientCfg, "<configuration><appSettings><add key=""A"" value=""1"" /><add key=""B"" value=""2"" /></appSettings></configuration>")
-        Settings.DeleteSetting("A")
-        Settings.DeleteSetting("Missing")
-        Dim kept As New XmlDocument
-        kept.Load(clientCfg)
-        Assert.Equal("B", kept.SelectSingleNode("/configuration/appSettings/add/@key").Value)
-        Assert.Equal(1, kept.SelectNodes("/configuration/appSettings/add").Count)
+                          Settings.SaveSetting("Kept", "2")
+                          Settings.DeleteSetting("Dup")
+                          Settings.DeleteSetting("Missing")
+                          doc.Load(cfg)
+                          Assert.Empty(doc.SelectNodes("/configuration/appSettings/add[@key='Dup']").Cast(Of XmlNode))
+                          Assert.Equal("2", doc.SelectSingleNode("/configuration/appSettings/add[@key='Kept']/@value").Value)
+                      End Sub)
     End Sub
 
     <Fact>
     Public Sub SingletonKeepsOneInstanceAndTheSessionValues()
-        Dim first = eReportSingleton.GetInstance()
         eReportSingleton.ConnString = "Data Source=x.db"
         Using f As New Form
+            ' The main form may be set before the first call creates the instance.
             eReportSingleton.frmMain = f
+            Dim first = eReportSingleton.GetInstance()
             Assert.Same(first, eReportSingleton.GetInstance())
             Assert.Same(f, eReportSingleton.frmMain)
         End Using
