@@ -319,9 +319,10 @@ Public Class FrmImport
         Dim oeR As New eReportClient.eReportFactory
         Try
             With OpenFileDialog1
-                .ShowDialog()
+                If .ShowDialog() <> DialogResult.OK Then Return False
             End With
-            ' An empty name returns False. CmdExport then stops before opening the connection.
+            ' A cancelled dialog or an empty name returns False. CmdExport then stops before opening
+            ' the connection.
             If OpenFileDialog1.FileName = "" Then Return False
             fn = OpenFileDialog1.FileName
 

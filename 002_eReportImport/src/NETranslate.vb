@@ -351,7 +351,7 @@ Public Class NETranslate
                     Next
                 End With
                 ' When adding a production row throws, the row is counted in iNERows and skipped,
-                ' and the remaining facilities are still translated.
+                ' and the remaining facilities are still translated. The count is reported at the end.
                 Try
                     dsNE1.Production.AddProductionRow(ProductionRow)
                 Catch ex As Exception
@@ -445,7 +445,7 @@ Public Class NETranslate
                                     Select Case XMLInjPress2Row.InjPressLoc
                                         Case "Tubing"
                                             If XMLInjPress2Row.IsInjPressDateNull Then
-                                                XMLInjPress2Row.SetInjPressDateNull()
+                                                .SetInjPressDateNull()
                                             Else
                                                 .InjPressDate = XMLInjPress2Row.InjPressDate
                                             End If
@@ -478,6 +478,7 @@ Public Class NETranslate
                     End With
                 Next
             Next
+            If iNERows > 0 Then Throw New Exception("Production rows that could not be added: " & iNERows.ToString)
 
         Catch ex As Exception
             ' Only the message of the inner exception is kept, prefixed with the method name. Its

@@ -125,6 +125,11 @@ Public Class ImportTests
                                                            "DisposalActivity table exported 2 records", "Injection table exported 1 records", "InjectionWells table exported 1 records"}
                                   Assert.Contains(count, Msg(frm))
                               Next
+                              ' Cancelling the open dialog stops the export; the file chosen before is not read again.
+                              frm.Controls("Msg").Text = ""
+                              AnswerButton("Cancel")
+                              Click(frm, "CmdExport")
+                              Assert.DoesNotContain("Connection Opened", Msg(frm))
 
                               Dim written As String = NewFile(".xml")
                               AnswerFile(written)

@@ -100,10 +100,18 @@ Public Class TranslateTests
     End Sub
 
     <Fact>
-    Public Sub TranslationsRefuseDataWithoutFacilitiesOrCompany()
+    Public Sub TranslationsRefuseDataWithoutFacilitiesOrCompanyOrWithARepeatedLease()
         Dim empty As New DataSet1
         Dim ex = Assert.Throws(Of Exception)(Sub() NETranslate.XML2NE(empty, New dsNE))
         Assert.Equal("NETranslate.XML2NE: No facilities in dataset", ex.Message)
+        Dim repeated As DataSet1 = NETranslate.NE2XML(SampleNE())
+        Dim lease = repeated.tblXMLFacility.NewtblXMLFacilityRow
+        lease.ForeignKey = repeated.tblXMLCompany.Rows(0)("PrimaryKey")
+        lease.FacID = "L-7"
+        lease.FacType = "Prod"
+        repeated.tblXMLFacility.AddtblXMLFacilityRow(lease)
+        ex = Assert.Throws(Of Exception)(Sub() NETranslate.XML2NE(repeated, New dsNE))
+        Assert.Equal("NETranslate.XML2NE: Production rows that could not be added: 1", ex.Message)
         Dim noCompany As dsNE = SampleNE()
         noCompany.Company.Clear()
         ex = Assert.Throws(Of Exception)(Sub() NETranslate.NE2XML(noCompany))
