@@ -15,12 +15,10 @@ Public Class eReportFactory
         Dim drowDisposition As DataRow
         Dim drowInventory As DataRow
 
-        Dim ds As DataSet1 = dseReport
-
         Try
             ' Key columns and "zt" columns are marked Hidden so WriteXMLRow skips them. The
             ' mapping change stays on the caller's DataSet after this call.
-            SetHiddenElements(ds)
+            SetHiddenElements(dseReport)
 
             xWriter.Formatting = Formatting.Indented
             xWriter.Indentation = 2
@@ -38,10 +36,10 @@ Public Class eReportFactory
             ' Only the first company row is written, and an empty tblXMLCompany throws here. The
             ' Company element stays open around all facilities, which OpenXML relies on to link
             ' them to this company.
-            xWriter.WriteElementString("CompID", CheckNull(ds.tblXMLCompany.Rows(0).Item("CompID")))
+            xWriter.WriteElementString("CompID", CheckNull(dseReport.tblXMLCompany.Rows(0).Item("CompID")))
 
             '*** Write Facility Information to XML file ***
-            For Each drowFac In ds.tblXMLFacility.Rows
+            For Each drowFac In dseReport.tblXMLFacility.Rows
                 ' Facilities with a null or empty FacID are left out of the file together with all
                 ' their child rows.
                 If drowFac("FacID") Is System.DBNull.Value Then
@@ -147,7 +145,6 @@ Public Class eReportFactory
     Private Sub WriteXMLRow(ByVal xWriter As XmlTextWriter, ByVal dRow As DataRow)
         Dim dtTab As DataTable
         Dim xCol As Short
-        Dim ColType As Type
         Dim ColVal As String
 
         Try
@@ -158,7 +155,6 @@ Public Class eReportFactory
                     ' Null cells produce no element, so a reader sees the column as absent rather
                     ' than empty.
                     If Not dRow.Item(xCol) Is System.DBNull.Value Then
-                        ColType = dRow.Item(xCol).GetType
                         ' Booleans are written in lowercase, as XML Schema expects. The default
                         ' string form would be "True" or "False".
                         If System.Type.GetTypeCode(dRow.Item(xCol).GetType) = TypeCode.Boolean Then
@@ -458,7 +454,7 @@ Public Class eReportFactory
                             If xInP(s1) = 0 Then
                                 dRowInjPres2 = ds.tblXMLInjPress2.NewRow
                                 dRowInjPres2.Item("ForeignKey") = dRowInj2.Item("PrimaryKey")
-                                dRowInjPres2.Item("InjPressLoc") = xInjectionTypes(CShort(s1))
+                                dRowInjPres2.Item("InjPressLoc") = xInjectionTypes(s1)
                                 ds.tblXMLInjPress2.AddtblXMLInjPress2Row(dRowInjPres2)
                             End If
                         Next
@@ -592,7 +588,7 @@ Public Class eReportFactory
                                         ' New dispositions carry an empty buyer ID rather than
                                         ' null.
                                         dRowDisposition.Item("DispBuyerID") = ""
-                                        dRowDisposition.Item("DispType") = xOilDispType(CShort(s1))
+                                        dRowDisposition.Item("DispType") = xOilDispType(s1)
                                         dRowDisposition.Item("DispQuantity") = DBNull.Value
                                         dRowDisposition.Item("DispBTU") = DBNull.Value
                                         ds.tblXMLDisposition.AddtblXMLDispositionRow(dRowDisposition)
@@ -644,7 +640,7 @@ Public Class eReportFactory
                                         dRowDisposition = ds.tblXMLDisposition.NewRow
                                         dRowDisposition.Item("ForeignKey") = dRowProduction.Item("PrimaryKey")
                                         dRowDisposition.Item("DispBuyerID") = ""
-                                        dRowDisposition.Item("DispType") = xGasDispType(CShort(s1))
+                                        dRowDisposition.Item("DispType") = xGasDispType(s1)
                                         dRowDisposition.Item("DispQuantity") = DBNull.Value
                                         dRowDisposition.Item("DispBTU") = DBNull.Value
                                         ds.tblXMLDisposition.AddtblXMLDispositionRow(dRowDisposition)
