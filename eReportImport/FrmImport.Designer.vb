@@ -77,7 +77,7 @@ Partial Class FrmImport
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(FrmImport))
-        Dim resources1 As System.Configuration.AppSettingsReader = New System.Configuration.AppSettingsReader()
+        Dim configurationAppSettings As System.Configuration.AppSettingsReader = New System.Configuration.AppSettingsReader()
         Dim UltraStatusPanel1 As Infragistics.Win.UltraWinStatusBar.UltraStatusPanel = New Infragistics.Win.UltraWinStatusBar.UltraStatusPanel()
         Dim UltraStatusPanel2 As Infragistics.Win.UltraWinStatusBar.UltraStatusPanel = New Infragistics.Win.UltraWinStatusBar.UltraStatusPanel()
         Me.Label1 = New System.Windows.Forms.Label()
@@ -199,7 +199,7 @@ Partial Class FrmImport
         '
         'Conn
         '
-        Me.Conn.ConnectionString = CType(resources1.GetValue("Conn.ConnectionString", GetType(System.String)), String)
+        Me.Conn.ConnectionString = CType(configurationAppSettings.GetValue("Conn.ConnectionString", GetType(System.String)), String)
         '
         'DAProduction
         '

@@ -13,7 +13,7 @@ Public Class FrmImport
     End Sub
 
     Private Sub cmdBuildConn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBuildConn.Click
-        Dim obj As MSDASC.DataLinks = New MSDASC.DataLinksClass
+        Dim objDataLinks As MSDASC.DataLinks = New MSDASC.DataLinksClass
         Dim objConn As ADODB.Connection = New ADODB.ConnectionClass
         Dim obj2 As System.Configuration.AppSettingsReader = New System.Configuration.AppSettingsReader
         Dim strConn As String
@@ -24,7 +24,7 @@ Public Class FrmImport
             objConn.ConnectionString = ConnString.Text
             ' Opens the data link dialog seeded with the current text. The user's edits come back
             ' in objConn.ConnectionString.
-            obj.PromptEdit(objConn)
+            objDataLinks.PromptEdit(objConn)
 
             'Strip "Provider=SQLOLEDB" from connection string
             If objConn.ConnectionString.Substring(0, 19) = "Provider=SQLOLEDB" Then
@@ -364,8 +364,8 @@ Public Class FrmImport
                 'Delete all records from the database tables
                 'Use the delimiter for Access databases (Access specific SQL)
                 If Conn.Provider.IndexOf("Jet OLEDB") > 0 Then d = "* " Else d = ""
-                ' State 0 is ConnectionState.Closed. The connection is closed again in Finally.
-                If Conn.State = 0 Then Conn.Open()
+                ' The connection is closed again in Finally.
+                If Conn.State = ConnectionState.Closed Then Conn.Open()
                 ' One command object is reused, and each table is emptied in turn. An error jumps
                 ' to the catch, so tables already cleared stay empty and the later ones are left
                 ' untouched.

@@ -581,7 +581,7 @@ Public Class NETranslate
             'PRODUCTION TRANSLATION
             '########################################
 
-            Dim aryOilAdjCodes() As String = New String(3) {"Oil_SI", "Oil_PR", "Gas_SI", "Gas_PR"}
+            Dim aryInventoryTypes() As String = New String(3) {"Oil_SI", "Oil_PR", "Gas_SI", "Gas_PR"}
             Dim aryNECols() As String = New String(3) {"OilWellsSI", "OilWellsPR", "GasWellsSI", "GasWellsPR"}
 
             For Each ProductionRow As dsNE.ProductionRow In dsNE1.Production
@@ -602,7 +602,7 @@ Public Class NETranslate
                 For I As Integer = 0 To 3
                     Dim XMLInventoryRow As DataSet1.tblXMLInventoryRow = dsXML.tblXMLInventory.NewtblXMLInventoryRow
                     XMLInventoryRow.ForeignKey = XMLFacilityRow.PrimaryKey
-                    XMLInventoryRow.InventoryType = aryOilAdjCodes(I)
+                    XMLInventoryRow.InventoryType = aryInventoryTypes(I)
                     ' The column is read by name through the untyped indexer so one loop covers
                     ' all four. A DBNull value becomes a null count.
                     If ProductionRow(aryNECols(I)) Is DBNull.Value Then
