@@ -531,6 +531,7 @@ Public Class NETranslate
                 Dim XMLInjectionRow As DataSet1.tblXMLInjectionRow = dsXML.tblXMLInjection.NewtblXMLInjectionRow
                 With XMLInjectionRow
                     .ForeignKey = XMLFacilityRow.PrimaryKey
+                    .InjFluid = "Water"
                     If DisposalRow.IsInjQuantityNull Then
                         .SetInjQuantityNull()
                     Else

@@ -49,6 +49,8 @@ Public Class TranslateTests
             Dim back As New dsNE
             NETranslate.XML2NE(filing, back)
             Assert.Equal(Contents(source), Contents(back))
+            ' The library's check runs on what Import writes, disposal well included.
+            Call New eReportFactory().CheckDS(filing)
         Finally
             RemoveHandler NETranslate.TranslateStatus, handler
         End Try
